@@ -99,6 +99,7 @@ Partial Class BelvaNoMain
         Me.PictureBox7 = New System.Windows.Forms.PictureBox()
         Me.PictureBox8 = New System.Windows.Forms.PictureBox()
         Me.PictureBox9 = New System.Windows.Forms.PictureBox()
+        Me.Button1 = New System.Windows.Forms.Button()
         CType(Me.ListenNow, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Player, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.RadioLogo, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -700,6 +701,7 @@ Partial Class BelvaNoMain
         '
         'TimerDude
         '
+        Me.TimerDude.Enabled = True
         Me.TimerDude.Interval = 8000
         '
         'buffer
@@ -803,6 +805,7 @@ Partial Class BelvaNoMain
         Me.Settingspanel.Controls.Add(Me.PictureBox7)
         Me.Settingspanel.Controls.Add(Me.PictureBox8)
         Me.Settingspanel.Controls.Add(Me.PictureBox9)
+        Me.Settingspanel.Controls.Add(Me.Button1)
         Me.Settingspanel.Location = New System.Drawing.Point(816, 12)
         Me.Settingspanel.Name = "Settingspanel"
         Me.Settingspanel.Size = New System.Drawing.Size(768, 294)
@@ -884,6 +887,15 @@ Partial Class BelvaNoMain
         Me.PictureBox9.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox9.TabIndex = 13
         Me.PictureBox9.TabStop = False
+        '
+        'Button1
+        '
+        Me.Button1.Location = New System.Drawing.Point(579, 127)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(75, 23)
+        Me.Button1.TabIndex = 14
+        Me.Button1.Text = "Button1"
+        Me.Button1.UseVisualStyleBackColor = True
         '
         'BelvaNoMain
         '
@@ -1069,5 +1081,6 @@ Partial Class BelvaNoMain
     Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox9 As System.Windows.Forms.PictureBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
 
 End Class

@@ -556,6 +556,7 @@ Public Class BelvaNoMain
                 File.Delete(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "belvano\stations\" & category))
 
             End If
+            Directory.CreateDirectory(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "belvano\stations"))
             My.Computer.Network.DownloadFile("http://www.stationplayer.example/xml/" & category, Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "belvano\stations\" & category))
             Dim MyXmlDocument As New XmlDocument
             MyXmlDocument.XmlResolver = Nothing
@@ -581,11 +582,12 @@ Public Class BelvaNoMain
 
                     If Not System.IO.File.Exists(System.IO.Path.Combine(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "belvano\icons\" & category.Substring(0, category.IndexOf(".")) & "\" & picBox.rsphoto_url.Substring(picBox.rsphoto_url.LastIndexOf("/") + 1)))) Then
 
+                        Directory.CreateDirectory(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "belvano\icons\" & category.Substring(0, category.IndexOf("."))))
                         My.Computer.Network.DownloadFile(picBox.rsphoto_url, Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "belvano\icons\" & category.Substring(0, category.IndexOf(".")) & "\" & picBox.rsphoto_url.Substring(picBox.rsphoto_url.LastIndexOf("/") + 1)))
 
                     End If
 
-                    picBox.Image = System.Drawing.Image.FromFile(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "belvano\icons\" & category.Substring(0, category.IndexOf(".")) & "\" & picBox.rsphoto_url.Substring(picBox.rsphoto_url.LastIndexOf("/") + 1)))
+                    picBox.Image = System.Drawing.Image.FromStream(New MemoryStream(File.ReadAllBytes(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "belvano\icons\" & category.Substring(0, category.IndexOf(".")) & "\" & picBox.rsphoto_url.Substring(picBox.rsphoto_url.LastIndexOf("/") + 1)))))
                     AddHandler picBox.Click, AddressOf Picturebox_Click
 
                     panelname.Controls.Add(picBox)
@@ -949,7 +951,7 @@ Public Class BelvaNoMain
         PanelH(HomeForm)
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
 
         Try
             Dim target As Uri = Nothing
@@ -1148,7 +1150,7 @@ Public Class BelvaNoMain
         PanelV(Settingspanel)
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim x As Object = New testform
         x.Show()
     End Sub
