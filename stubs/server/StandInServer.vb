@@ -49,7 +49,9 @@ Public Class StandInServer
         Using client
             Dim stream As NetworkStream = client.GetStream()
             Dim reader As New StreamReader(stream, Encoding.ASCII)
-            Dim request As String() = reader.ReadLine().Split(" "c)
+            Dim requestLine As String = reader.ReadLine()
+            If requestLine Is Nothing Then Return
+            Dim request As String() = requestLine.Split(" "c)
             Dim host As String = Nothing
             Dim line As String = reader.ReadLine()
             While Not String.IsNullOrEmpty(line)
