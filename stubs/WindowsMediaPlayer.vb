@@ -2,7 +2,6 @@
 ' platform. It plays no sound: it only keeps the state that BelvaNo sets and reads.
 Namespace Global.WMPLib
     Public Enum WMPPlayState
-        wmppsUndefined = 0
         wmppsStopped = 1
         wmppsPlaying = 3
     End Enum
@@ -10,7 +9,6 @@ End Namespace
 
 Namespace Global.AxWMPLib
     Public Class _WMPOCXEvents_BufferingEvent
-        Public start As Boolean
     End Class
 
     Public Class AxWindowsMediaPlayer
@@ -19,7 +17,7 @@ Namespace Global.AxWMPLib
 
         Private _url As String
         Public Property OcxState As AxHost.State
-        Public Property playState As WMPLib.WMPPlayState = WMPLib.WMPPlayState.wmppsUndefined
+        Public Property playState As WMPLib.WMPPlayState = WMPLib.WMPPlayState.wmppsStopped
         Public ReadOnly Property settings As New PlayerSettings
         Public ReadOnly Property network As New PlayerNetwork
         Public ReadOnly Property Ctlcontrols As PlayerControls
