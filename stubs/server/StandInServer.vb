@@ -75,7 +75,7 @@ Public Class StandInServer
             Case "/livecount.php"
                 Return Encoding.ASCII.GetBytes(Interlocked.Increment(liveCount).ToString())
             Case "/current.php"
-                requestPath = "/current.txt"
+                Return Encoding.ASCII.GetBytes(File.ReadAllText(Path.Combine(hostFolder, "current.txt")).Trim())
             Case "/images/rschecksum.php"
                 Using md5 As System.Security.Cryptography.MD5 = System.Security.Cryptography.MD5.Create()
                     For Each icon As String In Directory.GetFiles(Path.Combine(hostFolder, "images"), "*", SearchOption.AllDirectories).OrderBy(Function(name) name, StringComparer.Ordinal)
@@ -90,7 +90,6 @@ Public Class StandInServer
         End Select
         Dim served As String = Path.Combine(hostFolder, Uri.UnescapeDataString(requestPath).TrimStart("/"c))
         If Not File.Exists(served) Then Return Nothing
-        If requestPath = "/current.txt" Then Return Encoding.ASCII.GetBytes(File.ReadAllText(served).Trim())
         Return File.ReadAllBytes(served)
     End Function
 
