@@ -701,7 +701,6 @@ Partial Class BelvaNoMain
         '
         'TimerDude
         '
-        Me.TimerDude.Enabled = True
         Me.TimerDude.Interval = 8000
         '
         'buffer

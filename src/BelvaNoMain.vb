@@ -549,6 +549,7 @@ Public Class BelvaNoMain
         PanelH(HomeForm)
         Me.Activate()
         Me.Show()
+        TimerDude.Start()
     End Sub
     Private Sub AddPictureboxToPanel(category As String, panelname As FlowLayoutPanel)
         Try

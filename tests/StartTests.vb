@@ -95,7 +95,7 @@ Public Class StartTests
                 Dim dialog As Download = Application.OpenForms.OfType(Of Download)().FirstOrDefault()
                 If dialog IsNot Nothing AndAlso dialog.Visible Then
                     watch.Stop()
-                    whileLoading = dialog.Label1.Text
+                    whileLoading = dialog.Label1.Text & If(CType(Machine.Opened.Last(), BelvaNoMain).TimerDude.Enabled, " and the ticker", "")
                     dialog.Button1.PerformClick()
                 End If
             End Sub
