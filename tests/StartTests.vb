@@ -89,19 +89,22 @@ Public Class StartTests
         Dim version As String = Path.Combine(Machine.Site, "current.txt")
         File.WriteAllText(version, "2.0.0.0")
         Dim whileLoading As String = Nothing
+        Dim tickerWhileLoading As Boolean
         Dim watch As New Timer With {.Interval = 100, .Enabled = True}
         AddHandler watch.Tick,
             Sub()
                 Dim dialog As Download = Application.OpenForms.OfType(Of Download)().FirstOrDefault()
                 If dialog IsNot Nothing AndAlso dialog.Visible Then
                     watch.Stop()
-                    whileLoading = dialog.Label1.Text & If(CType(Machine.Opened.Last(), BelvaNoMain).TimerDude.Enabled, " and the ticker", "")
+                    whileLoading = dialog.Label1.Text
+                    tickerWhileLoading = CType(Machine.Opened.Last(), BelvaNoMain).TimerDude.Enabled
                     dialog.Button1.PerformClick()
                 End If
             End Sub
         Try
             Dim form As BelvaNoMain = Machine.Open()
             Assert.Equal("Υπάρχει διαθέσιμη νέα έκδοση του BelvaNo.", whileLoading)
+            Assert.False(tickerWhileLoading)
             Assert.Equal("http://www.stationplayer.example", Machine.Browsed())
             Assert.False(Application.OpenForms.OfType(Of Download)().Any(Function(dialog) dialog.Visible))
             Assert.EndsWith("version 1.0.0.0", form.Text)
