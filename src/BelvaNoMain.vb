@@ -11,7 +11,7 @@ Public Class BelvaNoMain
     Dim appDataPath As String = AppDomain.CurrentDomain.BaseDirectory
 
     Private Sub Player_Buffering(sender As System.Object, e As AxWMPLib._WMPOCXEvents_BufferingEvent) Handles Player.Buffering
-        Select Case e.ToString
+        Select Case Player.playState
             Case 1
             Case 2
             Case 4
@@ -52,27 +52,28 @@ Public Class BelvaNoMain
     Function RSS()
         TimerDude.Stop()
         Try
-            Using reader As XmlReader = XmlReader.Create("http://www.news.example/feed")
-                Dim feed As Object = SyndicationFeed.Load(reader)
-                For Each item As Object In feed.Items
-                    LinkLabel1.Refresh()
-                    LinkLabel1.Text = Convert.ToString(item.Title.text)
-                    For Each Link As SyndicationLink In item.Links
-                        LinkLabel1.Links(0).LinkData = Convert.ToString(Link.Uri)
-                        Exit For
+            Do
+                Using reader As XmlReader = XmlReader.Create("http://www.news.example/feed")
+                    Dim feed As Object = SyndicationFeed.Load(reader)
+                    For Each item As Object In feed.Items
+                        LinkLabel1.Refresh()
+                        LinkLabel1.Text = Convert.ToString(item.Title.text)
+                        For Each Link As SyndicationLink In item.Links
+                            LinkLabel1.Links(0).LinkData = Convert.ToString(Link.Uri)
+                            Exit For
+                        Next
+                        Dim sw As Stopwatch = New Stopwatch()
+                        sw.Start()
+                        ' Loop for the stopwatch
+                        While sw.Elapsed.TotalMilliseconds < 5000
+                            Application.DoEvents()
+                        End While
+                        sw.Stop()
                     Next
-                    Dim sw As Stopwatch = New Stopwatch()
-                    sw.Start()
-                    ' Loop for the stopwatch
-                    While sw.Elapsed.TotalMilliseconds < 5000
-                        Application.DoEvents()
-                    End While
-                    sw.Stop()
-                Next
-            End Using
-            RSS()
+                End Using
+            Loop
         Catch ex As Exception
-
+            TimerDude.Start()
         End Try
         Return True
     End Function
@@ -413,6 +414,7 @@ Public Class BelvaNoMain
         WorldHits.Location = New Point(816, 12)
         BalladsPanel.Location = New Point(816, 12)
         Copyrights.Location = New Point(816, 118)
+        Settingspanel.Location = New Point(816, 118)
 
 
         Previous.Location = New Point(11, 118)
@@ -444,8 +446,8 @@ Public Class BelvaNoMain
             Me.Enabled = True
         Else
 
-            Download.ShowDialog()
             Download.TopMost = True
+            Download.ShowDialog()
         End If
     End Sub
     Private Sub Form1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
@@ -565,8 +567,8 @@ Public Class BelvaNoMain
 
             Dim xmlx As System.Xml.XmlNodeList
             xmlx = MyXmlDocument.DocumentElement.SelectNodes("/radio_stations/station")
-            Try
-                For Each myNode As System.Xml.XmlNode In xmlx
+            For Each myNode As System.Xml.XmlNode In xmlx
+                Try
 
                     Dim picBox As New BelvaNoPictureBox
                     picBox.Name = myNode.SelectSingleNode("name").InnerText
@@ -581,24 +583,24 @@ Public Class BelvaNoMain
                     picBox.Cursor = Cursors.Hand
                     picBox.BackColor = Color.Transparent
 
-                    If Not System.IO.File.Exists(System.IO.Path.Combine(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "belvano\icons\" & category.Substring(0, category.IndexOf(".")) & "\" & picBox.rsphoto_url.Substring(picBox.rsphoto_url.LastIndexOf("/") + 1)))) Then
+                    If Not System.IO.File.Exists(System.IO.Path.Combine(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "belvano\icons\" & category.Substring(0, category.IndexOf(".")) & "\" & picBox.rsphoto_url.Substring(picBox.rsphoto_url.LastIndexOfAny(New Char() {"/"c, "\"c}) + 1)))) Then
 
                         Directory.CreateDirectory(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "belvano\icons\" & category.Substring(0, category.IndexOf("."))))
-                        My.Computer.Network.DownloadFile(picBox.rsphoto_url, Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "belvano\icons\" & category.Substring(0, category.IndexOf(".")) & "\" & picBox.rsphoto_url.Substring(picBox.rsphoto_url.LastIndexOf("/") + 1)))
+                        My.Computer.Network.DownloadFile(picBox.rsphoto_url, Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "belvano\icons\" & category.Substring(0, category.IndexOf(".")) & "\" & picBox.rsphoto_url.Substring(picBox.rsphoto_url.LastIndexOfAny(New Char() {"/"c, "\"c}) + 1)))
 
                     End If
 
-                    picBox.Image = System.Drawing.Image.FromStream(New MemoryStream(File.ReadAllBytes(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "belvano\icons\" & category.Substring(0, category.IndexOf(".")) & "\" & picBox.rsphoto_url.Substring(picBox.rsphoto_url.LastIndexOf("/") + 1)))))
+                    picBox.Image = System.Drawing.Image.FromStream(New MemoryStream(File.ReadAllBytes(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "belvano\icons\" & category.Substring(0, category.IndexOf(".")) & "\" & picBox.rsphoto_url.Substring(picBox.rsphoto_url.LastIndexOfAny(New Char() {"/"c, "\"c}) + 1)))))
                     AddHandler picBox.Click, AddressOf Picturebox_Click
 
                     panelname.Controls.Add(picBox)
-                Next
 
 
 
-            Catch ex As Exception
+                Catch ex As Exception
 
-            End Try
+                End Try
+            Next
         Catch ex As Exception
 
         End Try
@@ -697,6 +699,7 @@ Public Class BelvaNoMain
         PanelV(Newspanel)
     End Sub
     Private Sub BelvaNo_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        If e.CloseReason = CloseReason.WindowsShutDown Then Return
         e.Cancel = True
         Me.Hide()
         BelvaNoNotify.ShowBalloonTip(500, "BelvaNo: Εδώ είμαι!", "Για να ανοίξεις ξανά το belvano κάνε κλικ στο πορτοκαλί εικονίδιο! Για να κλείσεις το BelvaNo πάτα δεξί κλικ πάνω στο εικονίδιο και επίλεξε ΄Έξοδος΄", ToolTipIcon.Info)
@@ -1095,6 +1098,7 @@ Public Class BelvaNoMain
 
     Private Sub ΕλληνικάHitsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ΕλληνικάHitsToolStripMenuItem.Click
         PanelV(GreekHits)
+        Me.Show()
         Me.Activate()
 
     End Sub

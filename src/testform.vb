@@ -5,11 +5,13 @@ Public Class testform
 
     Private Sub testform_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Dim url As String = "http://www.sportsfeed.example/desktop/sports.txt"
-        Dim client As New Net.WebClient()
-        ' The download runs synchronously in Load, so the window appears only after the whole feed
-        ' arrives.
-        Dim red As StreamReader = New StreamReader(client.OpenRead(url))
-        TextBox1.Text = red.ReadToEnd
+        Using client As New Net.WebClient()
+            ' The download runs synchronously in Load, so the window appears only after the whole feed
+            ' arrives.
+            Using red As StreamReader = New StreamReader(client.OpenRead(url))
+                TextBox1.Text = red.ReadToEnd
+            End Using
+        End Using
 
     End Sub
 End Class

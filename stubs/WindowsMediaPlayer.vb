@@ -27,7 +27,7 @@ Namespace Global.AxWMPLib
             Ctlcontrols = New PlayerControls(Me)
         End Sub
 
-        ' Setting the address opens it and starts playing, as the control does.
+        ' Setting the address opens it, buffers it and starts playing, as the control does.
         Public Property URL As String
             Get
                 Return _url
@@ -36,6 +36,7 @@ Namespace Global.AxWMPLib
                 _url = value
                 network.bufferingProgress = If(String.IsNullOrEmpty(value), 0, 100)
                 playState = WMPLib.WMPPlayState.wmppsPlaying
+                RaiseEvent Buffering(Me, New _WMPOCXEvents_BufferingEvent())
             End Set
         End Property
 

@@ -61,6 +61,21 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub AStationWithoutADetailIsSkippedAndOneWithBackslashesInItsIconAddressLoads()
+        Dim list As String = Path.Combine(Machine.Site, "xml", "rock.xml")
+        Dim original As String = File.ReadAllText(list)
+        File.WriteAllText(list, original.Replace("<radio_stations>", "<radio_stations>" &
+            "<station><id>90</id><name>Χωρίς Σελίδα</name><url>http://stream.stationplayer.example/rock9</url><photo_url>http://www.stationplayer.example/images/rock/1.png</photo_url></station>" &
+            "<station><id>91</id><name>Ανάποδη Κάθετος</name><url>http://stream.stationplayer.example/rock10</url><photo_url>http://www.stationplayer.example/images\rock\2.png</photo_url><website>http://www.stationplayer.example/rock/10</website></station>"))
+        Try
+            Dim form As BelvaNoMain = Machine.Open()
+            Assert.Equal({"Ανάποδη Κάθετος", "Rock 104", "Κιθάρα FM"}, form.RockPanel.Controls.OfType(Of BelvaNoPictureBox)().Select(Function(box) box.rsname))
+        Finally
+            File.WriteAllText(list, original)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ANewIconChecksumRenewsTheIconCacheAndTheSameKeepsIt()
         Machine.Open().Dispose()
         Dim marker As String = Path.Combine(Machine.Cache, "icons", "marker")

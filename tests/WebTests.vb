@@ -11,13 +11,15 @@ Public Class WebTests
         Dim clock As Stopwatch = Stopwatch.StartNew()
         Dim form As BelvaNoMain = Machine.Open()
         Dim shown As New List(Of String)
+        Dim depths As New List(Of Integer)
         AddHandler form.LinkLabel1.TextChanged,
             Sub()
                 shown.Add(clock.ElapsedMilliseconds & " " & form.LinkLabel1.Text & " " & CStr(form.LinkLabel1.Links(0).LinkData))
-                If shown.Count = 2 Then File.Move(feed, feed & ".gone")
+                depths.Add(New StackTrace().FrameCount)
+                If shown.Count = 3 Then File.Move(feed, feed & ".gone")
             End Sub
         Try
-            Assert.True(Machine.PumpUntil(Function() shown.Count = 2, 30000))
+            Assert.True(Machine.PumpUntil(Function() shown.Count >= 3, 40000))
         Finally
             File.Move(feed & ".gone", feed)
         End Try
@@ -28,6 +30,9 @@ Public Class WebTests
         Assert.StartsWith("Πρώτη είδηση της ημέρας ", first(1))
         Assert.Equal("Δεύτερη είδηση της ημέρας http://www.news.example/1", second(1))
         Assert.Equal("http://www.news.example/2", form.LinkLabel1.Links(0).LinkData)
+        ' The next pass starts again from the first headline, on the stack of the first pass.
+        Assert.StartsWith("Πρώτη είδηση της ημέρας ", shown(2).Split({" "c}, 2)(1))
+        Assert.Equal(depths(0), depths(2))
     End Sub
 
     <Fact>
