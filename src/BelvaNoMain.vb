@@ -55,6 +55,7 @@ Public Class BelvaNoMain
             Do
                 Using reader As XmlReader = XmlReader.Create("http://www.news.example/feed")
                     Dim feed As Object = SyndicationFeed.Load(reader)
+                    If Not feed.Items.GetEnumerator().MoveNext() Then Exit Do
                     For Each item As Object In feed.Items
                         LinkLabel1.Refresh()
                         LinkLabel1.Text = Convert.ToString(item.Title.text)
@@ -73,8 +74,9 @@ Public Class BelvaNoMain
                 End Using
             Loop
         Catch ex As Exception
-            TimerDude.Start()
+
         End Try
+        TimerDude.Start()
         Return True
     End Function
     Sub Dark()

@@ -1,5 +1,6 @@
 ' Stand-in for the Windows Media Player ActiveX control (AxWMPLib, WMPLib), which does not exist on this
-' platform. It plays no sound: it only keeps the state that BelvaNo sets and reads.
+' platform. It plays no sound: it only keeps the state that BelvaNo sets and reads, and reports buffering
+' when an address opens.
 Namespace Global.WMPLib
     Public Enum WMPPlayState
         wmppsStopped = 1

@@ -36,6 +36,22 @@ Public Class WebTests
     End Sub
 
     <Fact>
+    Public Sub AFeedWithNoHeadlineLeavesTheWindowAnsweringAndTheTickerWaiting()
+        Dim feed As String = Path.Combine(Machine.Data, "www.news.example", "feed")
+        Dim original As String = File.ReadAllText(feed)
+        File.WriteAllText(feed, original.Substring(0, original.IndexOf("<item>")) & "</channel></rss>")
+        Try
+            Dim form As BelvaNoMain = Machine.Open()
+            Dim clock As Stopwatch = Stopwatch.StartNew()
+            Machine.Pump(9000)
+            Assert.InRange(clock.ElapsedMilliseconds, 9000, 10000)
+            Assert.True(form.TimerDude.Enabled)
+        Finally
+            File.WriteAllText(feed, original)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub AClickOnTheHeadlineOpensOnlyWebLinks()
         Dim form As BelvaNoMain = Machine.Open()
         form.LinkLabel1.Links(0).LinkData = "file:///etc/hosts"
