@@ -42,7 +42,7 @@ Public Class BelvaNoMain
     Private MouseDownX As Integer
     Private MouseDownY As Integer
 
-    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub BelvaNoMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         If e.Button = MouseButtons.Left Then
             IsFormBeingDragged = True
             MouseDownX = e.X
@@ -452,12 +452,12 @@ Public Class BelvaNoMain
             Download.ShowDialog()
         End If
     End Sub
-    Private Sub Form1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
+    Private Sub BelvaNoMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
         If e.Button = MouseButtons.Left Then
             IsFormBeingDragged = False
         End If
     End Sub
-    Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
+    Private Sub BelvaNoMain_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
         If IsFormBeingDragged Then
             Dim p As Point
             p = New Point()
@@ -467,7 +467,7 @@ Public Class BelvaNoMain
             p = Nothing
         End If
     End Sub
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub BelvaNoMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         TestUpdates()
         Application.EnableVisualStyles()
 
@@ -642,35 +642,35 @@ Public Class BelvaNoMain
 
     End Sub
 
-    Private Sub PictureBox33_Click_1(sender As Object, e As EventArgs) Handles Minimize.Click
+    Private Sub Minimize_Click(sender As Object, e As EventArgs) Handles Minimize.Click
         Hide()
         BelvaNoNotify.ShowBalloonTip(500, "BelvaNo: Εδώ είμαι!", "Για να ανοίξεις ξανά το belvano κάνε κλικ στο πορτοκαλί εικονίδιο! Για να κλείσεις το BelvaNo πάτα δεξί κλικ πάνω στο εικονίδιο και επίλεξε ΄Έξοδος΄", ToolTipIcon.Info)
         BelvaNoNotify.Visible = True
     End Sub
 
-    Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PauseButton.Click
+    Private Sub PauseButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PauseButton.Click
         PlayButton.Show()
         Player.Ctlcontrols.stop()
 
     End Sub
 
-    Private Sub PictureBox3_Click_1(sender As Object, e As EventArgs) Handles PlayButton.Click
+    Private Sub PlayButton_Click(sender As Object, e As EventArgs) Handles PlayButton.Click
         PlayButton.Hide()
         Player.Ctlcontrols.play()
     End Sub
 
-    Private Sub PictureBox56_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MuteButton.Click
+    Private Sub MuteButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MuteButton.Click
         Player.settings.mute = True
         MuteButton.Hide()
 
     End Sub
 
-    Private Sub PictureBox38_Click_1(sender As Object, e As EventArgs) Handles UnMute.Click
+    Private Sub UnMute_Click(sender As Object, e As EventArgs) Handles UnMute.Click
         Player.settings.mute = False
         MuteButton.Show()
     End Sub
 
-    Private Sub PictureBox40_Click_1(sender As Object, e As EventArgs) Handles NewsButton.Click
+    Private Sub NewsButton_Click(sender As Object, e As EventArgs) Handles NewsButton.Click
         ButV()
         If My.Settings.Theme = "Anime" Then
             NewsButton.Image = My.Resources.anim_ENHMERWSH_ON
@@ -700,7 +700,7 @@ Public Class BelvaNoMain
         End If
         PanelV(Newspanel)
     End Sub
-    Private Sub BelvaNo_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub BelvaNoMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         If e.CloseReason = CloseReason.WindowsShutDown Then Return
         e.Cancel = True
         Me.Hide()
@@ -724,15 +724,15 @@ Public Class BelvaNoMain
     End Sub
 
 
-    Private Sub PictureBox24_Click_1(sender As Object, e As EventArgs) Handles Facebook.Click
+    Private Sub Facebook_Click(sender As Object, e As EventArgs) Handles Facebook.Click
         Process.Start("https://www.facebook.com/pages/StationPlayer/100000000000000")
     End Sub
 
-    Private Sub PictureBox1_Click_1(sender As Object, e As EventArgs) Handles RadioLogo.Click
+    Private Sub RadioLogo_Click(sender As Object, e As EventArgs) Handles RadioLogo.Click
         Process.Start("http://www.stationplayer.example")
     End Sub
 
-    Private Sub PictureBox49_Click(sender As Object, e As EventArgs) Handles MainstreamButton.Click
+    Private Sub MainstreamButton_Click(sender As Object, e As EventArgs) Handles MainstreamButton.Click
         ButV()
         If My.Settings.Theme = "Anime" Then
             MainstreamButton.Image = My.Resources.anim_GREEKHITS_ON
@@ -763,7 +763,7 @@ Public Class BelvaNoMain
         PanelV(GreekHits)
     End Sub
 
-    Private Sub PictureBox42_Click_1(sender As Object, e As EventArgs) Handles SportsButton.Click
+    Private Sub SportsButton_Click(sender As Object, e As EventArgs) Handles SportsButton.Click
         ButV()
         If My.Settings.Theme = "Anime" Then
             SportsButton.Image = My.Resources.anim_ΑΤΗΛΙΤΙΚΑ_ON
@@ -794,7 +794,7 @@ Public Class BelvaNoMain
         PanelV(SportsPanel)
     End Sub
 
-    Private Sub PictureBox46_Click_1(sender As Object, e As EventArgs) Handles LaikaButton.Click
+    Private Sub LaikaButton_Click(sender As Object, e As EventArgs) Handles LaikaButton.Click
         ButV()
         If My.Settings.Theme = "Anime" Then
             LaikaButton.Image = My.Resources.anim_LAIKA_ON
@@ -825,7 +825,7 @@ Public Class BelvaNoMain
         PanelV(LaikaPanel)
     End Sub
 
-    Private Sub PictureBox51_Click(sender As Object, e As EventArgs) Handles DiaforaButton.Click
+    Private Sub DiaforaButton_Click(sender As Object, e As EventArgs) Handles DiaforaButton.Click
         ButV()
         If My.Settings.Theme = "Anime" Then
             DiaforaButton.Image = My.Resources.anim_DIAFORA_ON
@@ -953,7 +953,7 @@ Public Class BelvaNoMain
     End Sub
 
 
-    Private Sub PictureBox29_Click_1(sender As Object, e As EventArgs) Handles BelvaNoLogo.Click
+    Private Sub BelvaNoLogo_Click(sender As Object, e As EventArgs) Handles BelvaNoLogo.Click
         PanelH(HomeForm)
     End Sub
 
@@ -971,7 +971,7 @@ Public Class BelvaNoMain
 
     End Sub
 
-    Private Sub TimerDude_Tick_1(sender As Object, e As EventArgs) Handles TimerDude.Tick
+    Private Sub TimerDude_Tick(sender As Object, e As EventArgs) Handles TimerDude.Tick
         RSS()
 
     End Sub
@@ -1140,15 +1140,15 @@ Public Class BelvaNoMain
         Dota()
     End Sub
 
-    Private Sub PictureBox7_Click_1(sender As Object, e As EventArgs) Handles PictureBox7.Click
+    Private Sub PictureBox7_Click(sender As Object, e As EventArgs) Handles PictureBox7.Click
         uefa()
     End Sub
 
-    Private Sub PictureBox8_Click_1(sender As Object, e As EventArgs) Handles PictureBox8.Click
+    Private Sub PictureBox8_Click(sender As Object, e As EventArgs) Handles PictureBox8.Click
         nature()
     End Sub
 
-    Private Sub PictureBox9_Click_1(sender As Object, e As EventArgs) Handles PictureBox9.Click
+    Private Sub PictureBox9_Click(sender As Object, e As EventArgs) Handles PictureBox9.Click
         dali()
     End Sub
 
