@@ -30,7 +30,7 @@ Public Class BelvaNoMain
         If Player.playState = WMPLib.WMPPlayState.wmppsPlaying Then
             buffer.Text = "Buffering progress: " & Player.network.bufferingProgress.ToString & " % complete"
         Else
-            If (Player.network.bufferingProgress.ToString()) <> 100 Then
+            If Player.network.bufferingProgress <> 100 Then
                 buffer.Text = "Buffering progress: " & Player.network.bufferingProgress.ToString & " % complete"
             Else
                 buffer.Text = "Buffering progress: 0% complete"
@@ -54,11 +54,11 @@ Public Class BelvaNoMain
         Try
             Do
                 Using reader As XmlReader = XmlReader.Create("http://www.news.example/feed")
-                    Dim feed As Object = SyndicationFeed.Load(reader)
+                    Dim feed As SyndicationFeed = SyndicationFeed.Load(reader)
                     If Not feed.Items.GetEnumerator().MoveNext() Then Exit Do
-                    For Each item As Object In feed.Items
+                    For Each item As SyndicationItem In feed.Items
                         LinkLabel1.Refresh()
-                        LinkLabel1.Text = Convert.ToString(item.Title.text)
+                        LinkLabel1.Text = item.Title.Text
                         For Each Link As SyndicationLink In item.Links
                             LinkLabel1.Links(0).LinkData = Convert.ToString(Link.Uri)
                             Exit For
@@ -520,7 +520,7 @@ Public Class BelvaNoMain
 
         End Try
 
-        VolumeFull.Size = New Point((Player.settings.volume * 222 / 100), 13)
+        VolumeFull.Size = New Size((Player.settings.volume * 222 / 100), 13)
 
 
         If Not (String.IsNullOrEmpty(My.Settings.LastPlayed)) Then
@@ -549,7 +549,7 @@ Public Class BelvaNoMain
         Label6.Text = "To BelvaNo είναι μία ΔΩΡΕΑΝ εφαρμογή για το κοινό και σκοπό έχει να προσφέρει ευκολία στον χρήστη του διαδικτυακού ραδιοφώνου." & vbCrLf & "Δεν φέρουμε καμμία ευθύνη για σταθμούς οι οποίοι δεν έχουν εξασφαλίσει την νόμιμη άδεια της ΑΕΠΙ." & vbCrLf & "Τα πνευματικά δικαιώματα της εφαρμογής ανήκουν στην Contoso Labs (http://www.contoso.example)"
 
         'Set A Home Screen
-        LinkLabel1.Links(0).LinkData = Convert.ToString("http://www.news.example")
+        LinkLabel1.Links(0).LinkData = "http://www.news.example"
         PanelH(HomeForm)
         Me.Activate()
         Me.Show()
@@ -585,7 +585,7 @@ Public Class BelvaNoMain
                     picBox.Cursor = Cursors.Hand
                     picBox.BackColor = Color.Transparent
 
-                    If Not System.IO.File.Exists(System.IO.Path.Combine(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "belvano\icons\" & category.Substring(0, category.IndexOf(".")) & "\" & picBox.rsphoto_url.Substring(picBox.rsphoto_url.LastIndexOfAny(New Char() {"/"c, "\"c}) + 1)))) Then
+                    If Not System.IO.File.Exists(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "belvano\icons\" & category.Substring(0, category.IndexOf(".")) & "\" & picBox.rsphoto_url.Substring(picBox.rsphoto_url.LastIndexOfAny(New Char() {"/"c, "\"c}) + 1))) Then
 
                         Directory.CreateDirectory(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "belvano\icons\" & category.Substring(0, category.IndexOf("."))))
                         My.Computer.Network.DownloadFile(picBox.rsphoto_url, Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "belvano\icons\" & category.Substring(0, category.IndexOf(".")) & "\" & picBox.rsphoto_url.Substring(picBox.rsphoto_url.LastIndexOfAny(New Char() {"/"c, "\"c}) + 1)))
@@ -619,8 +619,8 @@ Public Class BelvaNoMain
     End Sub
     Public Shared Function CheckForInternetConnection() As Boolean
         Try
-            Using client As Object = New Net.WebClient()
-                Using stream As Object = client.OpenRead("http://www.stationplayer.example")
+            Using client As New Net.WebClient()
+                Using stream As Stream = client.OpenRead("http://www.stationplayer.example")
                     Return True
                 End Using
             End Using
@@ -999,14 +999,14 @@ Public Class BelvaNoMain
             MuteButton.Show()
         End If
         Player.settings.volume = VolumeTrack.Value
-        VolumeFull.Size = New Point((Player.settings.volume * 222 / 100), 13)
+        VolumeFull.Size = New Size((Player.settings.volume * 222 / 100), 13)
 
     End Sub
 
     Private Sub VolUpTimer_Tick(sender As Object, e As EventArgs) Handles VolUpTimer.Tick
         If Player.settings.volume < 100 Then
             Player.settings.volume = Player.settings.volume + 1
-            VolumeFull.Size = New Point((Player.settings.volume * 222 / 100), 13)
+            VolumeFull.Size = New Size((Player.settings.volume * 222 / 100), 13)
             VolumeTrack.Value = Player.settings.volume
         End If
     End Sub
@@ -1030,7 +1030,7 @@ Public Class BelvaNoMain
     Private Sub VolDownTimer_Tick(sender As Object, e As EventArgs) Handles VolDownTimer.Tick
         If Player.settings.volume > 0 Then
             Player.settings.volume = Player.settings.volume - 1
-            VolumeFull.Size = New Point((Player.settings.volume * 222 / 100), 13)
+            VolumeFull.Size = New Size((Player.settings.volume * 222 / 100), 13)
             VolumeTrack.Value = Player.settings.volume
         End If
     End Sub
@@ -1158,7 +1158,7 @@ Public Class BelvaNoMain
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim x As Object = New testform
+        Dim x As New testform
         x.Show()
     End Sub
 End Class
