@@ -306,7 +306,7 @@ Public Class BelvaNoMain
         Label5.Text = "Dota Edition"
         My.Settings.Save()
     End Sub
-    Function PanelV(Previous As FlowLayoutPanel)
+    Function PanelV(selected As FlowLayoutPanel)
 
         Newspanel.Location = New Point(816, 12)
         LaikaPanel.Location = New Point(816, 12)
@@ -321,9 +321,9 @@ Public Class BelvaNoMain
         Settingspanel.Location = New Point(816, 118)
 
 
-        Previous.Location = New Point(11, 118)
+        selected.Location = New Point(11, 118)
 
-        Return Previous
+        Return selected
     End Function
     Function ButV()
         If My.Settings.Theme = "Anime" Then
@@ -405,7 +405,7 @@ Public Class BelvaNoMain
 
         Return True
     End Function
-    Function PanelH(Previous As Panel)
+    Function PanelH(selected As Panel)
 
         Newspanel.Location = New Point(816, 12)
         LaikaPanel.Location = New Point(816, 12)
@@ -419,17 +419,17 @@ Public Class BelvaNoMain
         Settingspanel.Location = New Point(816, 118)
 
 
-        Previous.Location = New Point(11, 118)
-        Return Previous
+        selected.Location = New Point(11, 118)
+        Return selected
     End Function
-    Function Sta(ByRef URl As String, Now As String, link As String, im As Image) As Object
+    Function Sta(ByRef url As String, title As String, link As String, im As Image) As Object
         bufftimer.Start()
         MuteButton.Show()
         PlayButton.Hide()
-        Player.URL = URl
-        Now = Now
+        Player.URL = url
+        nowTitle = title
         nowurl = link
-        Listen.Text = "Ακούτε τώρα: " & Now & vbCrLf & "URL: " & nowurl
+        Listen.Text = "Ακούτε τώρα: " & nowTitle & vbCrLf & "URL: " & nowurl
         ListenNow.Image = im
 
         Return True
@@ -567,9 +567,9 @@ Public Class BelvaNoMain
             MyXmlDocument.XmlResolver = Nothing
             MyXmlDocument.Load(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "belvano\stations\" & category))
 
-            Dim xmlx As System.Xml.XmlNodeList
-            xmlx = MyXmlDocument.DocumentElement.SelectNodes("/radio_stations/station")
-            For Each myNode As System.Xml.XmlNode In xmlx
+            Dim stations As System.Xml.XmlNodeList
+            stations = MyXmlDocument.DocumentElement.SelectNodes("/radio_stations/station")
+            For Each myNode As System.Xml.XmlNode In stations
                 Try
 
                     Dim picBox As New BelvaNoPictureBox
@@ -609,13 +609,13 @@ Public Class BelvaNoMain
     End Sub
 
     Private Sub Picturebox_Click(sender As System.Object, e As System.EventArgs)
-        Dim senderx As BelvaNoPictureBox
-        senderx = sender
+        Dim station As BelvaNoPictureBox
+        station = sender
 
-        My.Settings.LastPlayed = senderx.Name.Split(New Char() {" "c})(0) + " " + senderx.Parent.Name
+        My.Settings.LastPlayed = station.Name.Split(New Char() {" "c})(0) + " " + station.Parent.Name
         My.Settings.Save()
 
-        Sta(senderx.rsurl, senderx.rsname, senderx.rsurl, senderx.Image)
+        Sta(station.rsurl, station.rsname, station.rsurl, station.Image)
     End Sub
     Public Shared Function CheckForInternetConnection() As Boolean
         Try

@@ -8,8 +8,8 @@ Public Class testform
         Using client As New Net.WebClient()
             ' The download runs synchronously in Load, so the window appears only after the whole feed
             ' arrives.
-            Using red As StreamReader = New StreamReader(client.OpenRead(url))
-                TextBox1.Text = red.ReadToEnd
+            Using reader As StreamReader = New StreamReader(client.OpenRead(url))
+                TextBox1.Text = reader.ReadToEnd
             End Using
         End Using
 
