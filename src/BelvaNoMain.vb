@@ -459,12 +459,7 @@ Public Class BelvaNoMain
     End Sub
     Private Sub BelvaNoMain_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
         If IsFormBeingDragged Then
-            Dim p As Point
-            p = New Point()
-            p.X = Me.Location.X + (e.X - MouseDownX)
-            p.Y = Me.Location.Y + (e.Y - MouseDownY)
-            Me.Location = p
-            p = Nothing
+            Me.Location = New Point(Me.Location.X + (e.X - MouseDownX), Me.Location.Y + (e.Y - MouseDownY))
         End If
     End Sub
     Private Sub BelvaNoMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
