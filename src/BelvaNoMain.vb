@@ -12,13 +12,13 @@ Public Class BelvaNoMain
 
     Private Sub Player_Buffering(sender As System.Object, e As AxWMPLib._WMPOCXEvents_BufferingEvent) Handles Player.Buffering
         Select Case Player.playState
-            Case 1
-            Case 2
-            Case 4
-            Case 5
-            Case 7
-            Case 8
-            Case 9
+            Case WMPLib.WMPPlayState.wmppsStopped
+            Case WMPLib.WMPPlayState.wmppsPaused
+            Case WMPLib.WMPPlayState.wmppsScanForward
+            Case WMPLib.WMPPlayState.wmppsScanReverse
+            Case WMPLib.WMPPlayState.wmppsWaiting
+            Case WMPLib.WMPPlayState.wmppsMediaEnded
+            Case WMPLib.WMPPlayState.wmppsTransitioning
                 bufftimer.Stop()
             Case Else
                 bufftimer.Interval = 100

@@ -4,7 +4,13 @@
 Namespace Global.WMPLib
     Public Enum WMPPlayState
         wmppsStopped = 1
+        wmppsPaused = 2
         wmppsPlaying = 3
+        wmppsScanForward = 4
+        wmppsScanReverse = 5
+        wmppsWaiting = 7
+        wmppsMediaEnded = 8
+        wmppsTransitioning = 9
     End Enum
 End Namespace
 
