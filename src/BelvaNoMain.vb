@@ -55,7 +55,7 @@ Public Class BelvaNoMain
             Do
                 Using reader As XmlReader = XmlReader.Create("http://www.news.example/feed")
                     Dim feed As SyndicationFeed = SyndicationFeed.Load(reader)
-                    If Not feed.Items.GetEnumerator().MoveNext() Then Exit Do
+                    If Not feed.Items.Any() Then Exit Do
                     For Each item As SyndicationItem In feed.Items
                         LinkLabel1.Refresh()
                         LinkLabel1.Text = item.Title.Text
