@@ -427,9 +427,8 @@ Public Class BelvaNoMain
         MuteButton.Show()
         PlayButton.Hide()
         Player.URL = url
-        nowTitle = title
         nowurl = link
-        Listen.Text = "Ακούτε τώρα: " & nowTitle & vbCrLf & "URL: " & nowurl
+        Listen.Text = "Ακούτε τώρα: " & title & vbCrLf & "URL: " & nowurl
         ListenNow.Image = im
 
         Return True
