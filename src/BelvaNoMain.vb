@@ -579,14 +579,16 @@ Public Class BelvaNoMain
                     picBox.Cursor = Cursors.Hand
                     picBox.BackColor = Color.Transparent
 
-                    If Not System.IO.File.Exists(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "belvano\icons\" & category.Substring(0, category.IndexOf(".")) & "\" & picBox.rsphoto_url.Substring(picBox.rsphoto_url.LastIndexOfAny(New Char() {"/"c, "\"c}) + 1))) Then
+                    Dim iconFolder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "belvano\icons\" & category.Substring(0, category.IndexOf(".")))
+                    Dim iconFile As String = iconFolder & "\" & picBox.rsphoto_url.Substring(picBox.rsphoto_url.LastIndexOfAny(New Char() {"/"c, "\"c}) + 1)
+                    If Not System.IO.File.Exists(iconFile) Then
 
-                        Directory.CreateDirectory(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "belvano\icons\" & category.Substring(0, category.IndexOf("."))))
-                        My.Computer.Network.DownloadFile(picBox.rsphoto_url, Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "belvano\icons\" & category.Substring(0, category.IndexOf(".")) & "\" & picBox.rsphoto_url.Substring(picBox.rsphoto_url.LastIndexOfAny(New Char() {"/"c, "\"c}) + 1)))
+                        Directory.CreateDirectory(iconFolder)
+                        My.Computer.Network.DownloadFile(picBox.rsphoto_url, iconFile)
 
                     End If
 
-                    picBox.Image = System.Drawing.Image.FromStream(New MemoryStream(File.ReadAllBytes(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "belvano\icons\" & category.Substring(0, category.IndexOf(".")) & "\" & picBox.rsphoto_url.Substring(picBox.rsphoto_url.LastIndexOfAny(New Char() {"/"c, "\"c}) + 1)))))
+                    picBox.Image = System.Drawing.Image.FromStream(New MemoryStream(File.ReadAllBytes(iconFile)))
                     AddHandler picBox.Click, AddressOf Picturebox_Click
 
                     panelname.Controls.Add(picBox)
